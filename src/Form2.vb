@@ -30,8 +30,13 @@ Public Class Form2
 
         Dim displayInfo As IO.StreamReader = New IO.StreamReader(tPath & "\deviatedTALREFEN2.nfo", textEncoding)
         iNFO.Text = displayInfo.ReadToEnd()
+        displayInfo.Close()
 
         key.Start()
+    End Sub
+
+    Private Sub Form2_FormClosed(sender As Object, e As FormClosedEventArgs) Handles MyBase.FormClosed
+        key.Stop()
     End Sub
 
     Public Declare Function GetAsyncKeyState Lib "USER32" (ByVal vKey As Integer) As Short
