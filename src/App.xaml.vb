@@ -11,10 +11,6 @@ Partial Public Class Application
     Private Function MyDomain_AssemblyResolve(ByVal sender As Object, ByVal args As ResolveEventArgs) As System.Reflection.Assembly Handles MyDomain.AssemblyResolve
         If args.Name.Contains("BassMOD.Net") Then
             Return System.Reflection.Assembly.Load(My.Resources.BassMOD_Net)
-        Else
-            If args.Name.Contains("BassMOD.Net") Then
-                Return System.Reflection.Assembly.Load(My.Resources.BassMOD_Net)
-            End If
         End If
         ' Returning Nothing lets the runtime fail normally for any other assembly.
         Return Nothing
