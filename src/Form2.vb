@@ -3,7 +3,7 @@ Imports System.IO
 Imports System.Text
 
 Public Class Form2
-    Private key As New System.Windows.Threading.DispatcherTimer
+    Private keyTimer As New System.Windows.Threading.DispatcherTimer
 
     Public Sub New()
 
@@ -11,8 +11,8 @@ Public Class Form2
         InitializeComponent()
 
         ' Add any initialization after the InitializeComponent() call.
-        key.Interval = TimeSpan.FromMilliseconds(1)
-        AddHandler key.Tick, AddressOf Key_Tick
+        keyTimer.Interval = TimeSpan.FromMilliseconds(1)
+        AddHandler keyTimer.Tick, AddressOf KeyTimer_Tick
     End Sub
 
     Private Sub Form2_Load(sender As Object, e As EventArgs) Handles MyBase.Load
@@ -28,20 +28,20 @@ Public Class Form2
         ' Code page 437 maps bytes above 127 to the DOS line and block characters.
         Dim textEncoding As Encoding = Encoding.GetEncoding(437)
 
-        Dim displayInfo As IO.StreamReader = New IO.StreamReader(tPath & "\deviatedTALREFEN2.nfo", textEncoding)
-        iNFO.Text = displayInfo.ReadToEnd()
-        displayInfo.Close()
+        Dim nfoReader As IO.StreamReader = New IO.StreamReader(tPath & "\deviatedTALREFEN2.nfo", textEncoding)
+        iNFO.Text = nfoReader.ReadToEnd()
+        nfoReader.Close()
 
-        key.Start()
+        keyTimer.Start()
     End Sub
 
     Private Sub Form2_FormClosed(sender As Object, e As FormClosedEventArgs) Handles MyBase.FormClosed
-        key.Stop()
+        keyTimer.Stop()
     End Sub
 
     Public Declare Function GetAsyncKeyState Lib "USER32" (ByVal vKey As Integer) As Short
 
-    Private Sub Key_Tick(sender As Object, e As EventArgs)
+    Private Sub KeyTimer_Tick(sender As Object, e As EventArgs)
         ' Nonzero even when another window has focus, or when the key was tapped since the last
         ' poll.
         If Form2.GetAsyncKeyState(Keys.Escape) <> 0 Then
